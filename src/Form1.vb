@@ -4,7 +4,7 @@ Public Class Form1
     Inherits MetroSuite.MetroForm
 
     Public WithEvents client As New System.Net.WebClient
-    Public publickey = ""
+    Public publickey = My.Resources.PublicKey
     Private mouseOffset As Point  'Declare this at the class level
     Private Declare Function ReleaseCapture Lib "user32" Alias "ReleaseCapture" () As Integer
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As Object) As Integer
@@ -98,7 +98,7 @@ Public Class Form1
             Dim sig As Byte() = System.Convert.FromBase64String(signature)
             rsa.FromXmlString(publickey)
 
-            Return rsa.VerifyData(btData, GetType(Security.Cryptography.SHA1), sig)
+            Return rsa.VerifyData(btData, GetType(Security.Cryptography.SHA1CryptoServiceProvider), sig)
         Catch
             'Invalid Signature
             Return False
@@ -119,7 +119,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
-            If (sw_s2_signatur.Status = MetroSwitch.CurrentStatus.Right) Then
+            If (sw_s2_signatur.Status = MetroSwitch.CurrentStatus.Left) Then
                 bgw_install.ReportProgress(-99, ex.Message)
                 Exit Sub
             End If
@@ -197,7 +197,9 @@ Public Class Form1
             End If
 
             If (sw_s2_start.Status = MetroSwitch.CurrentStatus.Left) Then
-                CreateShortcut("%APPDATA%\Microsoft\Windows\Start Menu\" & My.Resources.Programmname & "\" & My.Resources.Programmname & ".lnk", startdatei, "", "", txt_s2_folder.Text)
+                Dim startmenu As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData) & "\Microsoft\Windows\Start Menu\" & My.Resources.Programmname
+                My.Computer.FileSystem.CreateDirectory(startmenu)
+                CreateShortcut(startmenu & "\" & My.Resources.Programmname & ".lnk", startdatei, "", "", txt_s2_folder.Text)
             End If
             changeTab(TabPage4)
         Else
