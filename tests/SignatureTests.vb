@@ -1,17 +1,13 @@
 Public Class SignatureTests
     Private Shared ReadOnly Data As Byte() = Text.Encoding.UTF8.GetBytes("programm.exe" & vbCrLf & "liesmich.txt")
 
-    Private Shared Function SignatureOf(data As Byte(), Optional keyXml As String = Nothing) As String
-        Return Sign(data, keyXml).Substring(3)
-    End Function
-
     <Fact>
     Public Sub CheckSignatureAcceptsDataAndAFileSignedWithTheKey()
         Dim file As String = Path.Combine(NewFolder(), "programm.exe")
         IO.File.WriteAllBytes(file, Data)
         WithForm(Sub(form)
-                     Assert.True(form.checkSignature(Data, SignatureOf(Data)))
-                     Assert.True(form.checkSignature(file, SignatureOf(Data)))
+                     Assert.True(form.checkSignature(Data, Sign(Data)))
+                     Assert.True(form.checkSignature(file, Sign(Data)))
                  End Sub)
     End Sub
 
@@ -24,8 +20,8 @@ Public Class SignatureTests
             otherKey = rsa.ToXmlString(True)
         End Using
         WithForm(Sub(form)
-                     Assert.False(form.checkSignature(changed, SignatureOf(Data)))
-                     Assert.False(form.checkSignature(Data, SignatureOf(Data, otherKey)))
+                     Assert.False(form.checkSignature(changed, Sign(Data)))
+                     Assert.False(form.checkSignature(Data, Sign(Data, otherKey)))
                      Assert.False(form.checkSignature(Data, "kein base64!"))
                  End Sub)
     End Sub

@@ -3,19 +3,21 @@
 ''' <summary>Runs Form1 as the program creates it, on one thread that pumps the messages of all tests, as Mono's WinForms wants.</summary>
 Public Module Wizard
     Public ReadOnly Programmname As String = Global.de.elrorex.install.My.Resources.Programmname
-    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)()
-    Private ReadOnly UiThread As Thread = StartUiThread()
+    ''' <summary>The three characters that the wizard skips at the start of the list and of each .sig file.</summary>
+    Private Const Skipped As String = "#" & vbCrLf
+    Private ReadOnly Work As Concurrent.BlockingCollection(Of Action) = StartUiThread()
 
-    Private Function StartUiThread() As Thread
+    Private Function StartUiThread() As Concurrent.BlockingCollection(Of Action)
+        Dim jobs As New Concurrent.BlockingCollection(Of Action)()
         Dim ui As New Thread(Sub()
                                  SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-                                 For Each job As Action In Work.GetConsumingEnumerable()
+                                 For Each job As Action In jobs.GetConsumingEnumerable()
                                      job()
                                  Next
                              End Sub) With {.IsBackground = True}
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
-        Return ui
+        Return jobs
     End Function
 
     Public Sub WithForm(test As Action(Of Form1))
@@ -43,7 +45,7 @@ Public Module Wizard
         Return folder
     End Function
 
-    ''' <summary>Serves the files at ParentURL through python3's http.server and installs them into a new folder.</summary>
+    ''' <summary>Serves the files at ParentURL through python3's http.server and installs them into the target folder.</summary>
     Public Sub Install(form As Form1, served As String, target As String)
         Dim port As Integer = New Uri(Global.de.elrorex.install.My.Resources.ParentURL).Port
         Using server As Process = Process.Start(New ProcessStartInfo("python3", $"-m http.server {port} --bind localhost --directory {served}") With {.UseShellExecute = False})
@@ -80,20 +82,20 @@ Public Module Wizard
     Public Function Serve(files As Dictionary(Of String, Byte()), signed As Boolean) As String
         Dim served As String = NewFolder()
         Dim list As String = String.Join(vbCrLf, files.Keys)
-        File.WriteAllText(Path.Combine(served, "filelist.txt"), "#" & vbCrLf & list)
-        If signed Then File.WriteAllText(Path.Combine(served, "filelist.txt.sig"), Sign(Text.Encoding.UTF8.GetBytes(list)))
+        File.WriteAllText(Path.Combine(served, "filelist.txt"), Skipped & list)
+        If signed Then File.WriteAllText(Path.Combine(served, "filelist.txt.sig"), Skipped & Sign(Text.Encoding.UTF8.GetBytes(list)))
         For Each entry In files
             File.WriteAllBytes(Path.Combine(served, entry.Key), entry.Value)
-            If signed Then File.WriteAllText(Path.Combine(served, entry.Key & ".sig"), Sign(entry.Value))
+            If signed Then File.WriteAllText(Path.Combine(served, entry.Key & ".sig"), Skipped & Sign(entry.Value))
         Next
         Return served
     End Function
 
-    ''' <summary>A .sig file's text: three skipped characters, then the base64 of the SHA-1 RSA signature.</summary>
+    ''' <summary>The base64 of the SHA-1 RSA signature, as a .sig file holds it after its skipped characters.</summary>
     Public Function Sign(data As Byte(), Optional keyXml As String = Nothing) As String
         Using rsa As New Security.Cryptography.RSACryptoServiceProvider()
             rsa.FromXmlString(If(keyXml, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "privatekey.xml"))))
-            Return "#" & vbCrLf & Convert.ToBase64String(rsa.SignData(data, "SHA1"))
+            Return Convert.ToBase64String(rsa.SignData(data, "SHA1"))
         End Using
     End Function
 End Module
