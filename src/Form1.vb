@@ -127,7 +127,7 @@ Public Class Form1
 
         Dim lines() As String = downloadedstring.Split(vbCrLf)
         For Each line As String In lines
-            bgw_install.ReportProgress(-2, line)
+            If (line.Trim() <> "") Then bgw_install.ReportProgress(-2, line)
         Next
         bgw_install.ReportProgress(-3)
 
@@ -165,12 +165,23 @@ Public Class Form1
         End If
     End Sub
 
+    Private Sub bgw_install_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs) Handles bgw_install.RunWorkerCompleted
+        If (e.Error IsNot Nothing) Then
+            MsgBox("Installation fehlgeschlagen." & vbNewLine & vbNewLine & "Die Dateiliste konnte nicht geladen werden." & vbNewLine & vbNewLine & "Mehr Informationen:" & vbNewLine & e.Error.Message, MsgBoxStyle.Critical)
+            End
+        End If
+    End Sub
+
     Private Sub client_DownloadProgressChanged(sender As Object, e As Net.DownloadProgressChangedEventArgs) Handles client.DownloadProgressChanged
         pb_s3_progress.Value = index * 100 + e.ProgressPercentage
         lbl_s3_progress.Text = "Datei " & index + 1 & " von " & filelist.Count & ": " & filelist.Item(index)
     End Sub
 
     Private Sub client_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles client.DownloadFileCompleted
+        If (e.Error IsNot Nothing) Then
+            MsgBox("Installation fehlgeschlagen." & vbNewLine & vbNewLine & "Der Download von " & filelist.Item(index) & " ist fehlgeschlagen." & vbNewLine & vbNewLine & "Mehr Informationen:" & vbNewLine & e.Error.Message, MsgBoxStyle.Critical)
+            End
+        End If
 
         Try
             If (sw_s2_signatur.Status = MetroSwitch.CurrentStatus.Left) Then
@@ -218,6 +229,7 @@ Public Class Form1
             shortcut.WorkingDirectory = sWorkingDir
 
             shortcut.Save()
+            Return True
         Catch ex As Exception
             If System.IO.File.Exists(sLinkFile) Then
                 Kill(sLinkFile)

@@ -16,10 +16,12 @@ Public Class InstallTests
     Public Sub InstallDownloadsEachListedFileIntoTheFolder()
         Dim home As String = NewHome()
         Dim target As String = Path.Combine(NewFolder(), "Ziel")
+        Dim served As String = Serve(Files, signed:=False)
+        File.AppendAllText(Path.Combine(served, "filelist.txt"), vbCrLf)    ' a line end after the last name is no entry
         WithForm(Sub(form)
                      form.sw_s2_desktop.Status = MetroSuite.MetroSwitch.CurrentStatus.Right
                      form.sw_s2_start.Status = MetroSuite.MetroSwitch.CurrentStatus.Right
-                     Install(form, Serve(Files, signed:=False), target)
+                     Install(form, served, target)
                      Assert.Equal(form.pb_s3_progress.Maximum, form.pb_s3_progress.Value)
                  End Sub)
         For Each entry In Files
