@@ -23,7 +23,7 @@ Public Class Form1
             Location = mousePos
         End If
     End Sub
-    Private Sub Label1_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles txt_title.MouseDown
+    Private Sub txt_title_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles txt_title.MouseDown
 
         ReleaseCapture()
         SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
@@ -47,7 +47,7 @@ Public Class Form1
         txt_s2_folder.Text = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\" & My.Resources.Programmname
     End Sub
 
-    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles cmd_s2_weiter.Click
+    Private Sub cmd_s2_weiter_Click(sender As Object, e As EventArgs) Handles cmd_s2_weiter.Click
         changeTab(TabPage3)
         If (Not My.Computer.FileSystem.DirectoryExists(txt_s2_folder.Text)) Then
             My.Computer.FileSystem.CreateDirectory(txt_s2_folder.Text)
