@@ -143,8 +143,7 @@ Public Class Form1
     End Function
     REM Convert String to byte array
     Function TextStringToByteArray(ByRef str As String) As Byte()
-        Dim encoding As System.Text.Encoding = System.Text.Encoding.Default
-        Return encoding.GetBytes(str)
+        Return System.Text.Encoding.Default.GetBytes(str)
     End Function
     Private Sub bgw_install_ProgressChanged(sender As Object, e As ComponentModel.ProgressChangedEventArgs) Handles bgw_install.ProgressChanged
         If (e.ProgressPercentage = -1) Then
